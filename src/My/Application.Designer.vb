@@ -1,0 +1,11 @@
+Namespace My
+
+    'The project's own part of My.Application: it names the form that the program starts with.
+    Partial Friend Class MyApplication
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.WindowsApplication4.Form1
+        End Sub
+    End Class
+End Namespace
