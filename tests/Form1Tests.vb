@@ -23,25 +23,18 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub PickingAnOldTestamentBookShowsItsAddress()
+    ' One row for each book list: ListBox1 holds the Old Testament, ListBox2 the New.
+    <Theory>
+    <InlineData(0, "ListBox1", 0, "http://mbible.com/kjv/genesis/1.htm", "King James Version", "genesis")>
+    <InlineData(1, "ListBox2", 3, "http://mbible.com/niv/john/1.htm", "New Internation Version", "john")>
+    Public Sub PickingABookShowsItsChapterOneAddress(translationIndex As Integer, list As String, bookIndex As Integer,
+                                                     address As String, translation As String, book As String)
         Using form As New WindowsApplication4.Form1()
             form.Show()
-            Pick(form, "ComboBox1", 0)
-            Pick(form, "ListBox1", 0)
-            Assert.EndsWith(" = (http://mbible.com/kjv/genesis/1.htm)", form.Text)
-            Assert.Equal("Selected Tranlation: King James Version   Selected Book: genesis", form.Controls("Label3").Text)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub PickingANewTestamentBookShowsItsAddress()
-        Using form As New WindowsApplication4.Form1()
-            form.Show()
-            Pick(form, "ComboBox1", 1)
-            Pick(form, "ListBox2", 3)
-            Assert.EndsWith(" = (http://mbible.com/niv/john/1.htm)", form.Text)
-            Assert.Equal("Selected Tranlation: New Internation Version   Selected Book: john", form.Controls("Label3").Text)
+            Pick(form, "ComboBox1", translationIndex)
+            Pick(form, list, bookIndex)
+            Assert.EndsWith(" = (" & address & ")", form.Text)
+            Assert.Equal("Selected Tranlation: " & translation & "   Selected Book: " & book, form.Controls("Label3").Text)
         End Using
     End Sub
 
@@ -50,6 +43,7 @@ Public Class Form1Tests
         Dim form As New WindowsApplication4.Form1()
         Dim reason = CloseReason.None
         AddHandler form.FormClosing, Sub(sender, e) reason = e.CloseReason
+        ' Should EXIT not end the application, the form is closed here so that the test fails, not hangs.
         AddHandler form.Shown, Sub(sender, e)
                                    CType(form.Controls("Button1"), Button).PerformClick()
                                    If Not form.IsDisposed Then form.Close()
